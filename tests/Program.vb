@@ -1,0 +1,28 @@
+''' <summary>Starts the main window once, as the program does, with settings that keep start-up prompts away.</summary>
+Module Program
+
+    Public ReadOnly Property Main As fclsAssistant
+        Get
+            Return Global.Electronics_Assistant.My.MyProject.Forms.fclsAssistant
+        End Get
+    End Property
+
+    Private Started As Boolean
+
+    Public Sub Start()
+        If Started Then Return
+        Started = True
+        UI.Run(Sub()
+                   Dim Version As Version = GetType(fclsAssistant).Assembly.GetName().Version
+                   AllUsers.GetSetting("Options", "RegisteredVersion", "")
+                   CurrentUser.GetSetting("Options", "ShowSplashScreen", True)
+                   AllUsers.SaveSetting("Options", "RegisteredVersion", Version.Major & "." & Version.Minor)
+                   CurrentUser.SaveSetting("Options", "ShowSplashScreen", False)
+                   CurrentUser.SaveSetting("Options", "AutoUpdate", False)
+                   AllUsers.SaveSetting("Options", "AutoUpdate", False)
+                   CurrentUser.SaveSetting("Options", "ConfirmExit", False)
+                   Main.Show()
+               End Sub)
+    End Sub
+
+End Module

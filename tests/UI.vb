@@ -1,0 +1,80 @@
+Imports System.Threading
+
+''' <summary>
+''' Runs test code on one UI thread with a message loop, as the program runs, and answers the
+''' dialogs that code opens the way a user would.
+''' </summary>
+Module UI
+
+    Private Marshal As Control
+
+    ''' <summary>Runs the action on the UI thread and waits for it.</summary>
+    Public Sub Run(ByVal Action As Action)
+        If Marshal Is Nothing Then
+            Dim Ready As New ManualResetEvent(False)
+            Dim Thread As New Thread(Sub()
+                                         Marshal = New Control
+                                         Marshal.CreateControl()
+                                         Dim Handle = Marshal.Handle
+                                         Ready.Set()
+                                         Application.Run()
+                                     End Sub)
+            Thread.SetApartmentState(ApartmentState.STA)
+            Thread.IsBackground = True
+            Thread.Start()
+            Ready.WaitOne()
+        End If
+        Dim Failure As Exception = Nothing
+        Marshal.Invoke(Sub()
+                           Try
+                               Action()
+                           Catch ex As Exception
+                               Failure = ex
+                           End Try
+                       End Sub)
+        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+    End Sub
+
+    ''' <summary>
+    ''' The next time a visible form that Match accepts is open, calls Respond with it. Call before
+    ''' the code that shows the dialog, on the UI thread.
+    ''' </summary>
+    Public Sub WhenShown(ByVal Match As Func(Of Form, Boolean), ByVal Respond As Action(Of Form))
+        Dim Poll As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler Poll.Tick, Sub()
+                                  For Each Open As Form In Application.OpenForms
+                                      If Open.Visible AndAlso Match(Open) Then
+                                          Poll.Stop()
+                                          Poll.Dispose()
+                                          Respond(Open)
+                                          Exit For
+                                      End If
+                                  Next
+                              End Sub
+        Poll.Start()
+    End Sub
+
+    ''' <summary>Presses the button with this text on the next message box, and returns the message it showed.</summary>
+    Public Function AnswerMessage(ByVal Button As String) As Func(Of String)
+        Dim Message As String = Nothing
+        WhenShown(Function(f) f.GetType.Name = "MessageBoxForm",
+                  Sub(f)
+                      Message = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)
+                      Click(f, Button)
+                  End Sub)
+        Return Function() Message
+    End Function
+
+    ''' <summary>Clicks the button on the form whose text, without its access key, is Text.</summary>
+    Public Function Click(ByVal Owner As Control, ByVal Text As String) As Boolean
+        For Each Item As Control In Owner.Controls
+            If TypeOf Item Is Button AndAlso Item.Text.Replace("&", "") = Text Then
+                CType(Item, Button).PerformClick()
+                Return True
+            End If
+            If Click(Item, Text) Then Return True
+        Next
+        Return False
+    End Function
+
+End Module
