@@ -153,6 +153,8 @@ Module Assistant
         Dim Index As Integer = Lowest
         Dim Number As Decimal
 
+        ' Zero is shown in the base unit
+        If Size = 0 Then Index = Math.Max(Lowest, Math.Min(4, Highest))
         Do While Index < Highest AndAlso Size >= Multipliers(Index + 1)
             Index += 1
         Loop

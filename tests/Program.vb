@@ -25,4 +25,18 @@ Module Program
                End Sub)
     End Sub
 
+    ''' <summary>Opens a calculator through its menu item, hands it to Check and closes it again.</summary>
+    Public Sub Calculator(Of T As Form)(ByVal Item As Func(Of ToolStripMenuItem), ByVal Check As Action(Of T))
+        Start()
+        UI.Run(Sub()
+                   Item().PerformClick()
+                   Dim Child As T = Main.MdiChildren.OfType(Of T).Single
+                   Try
+                       Check(Child)
+                   Finally
+                       Child.Close()
+                   End Try
+               End Sub)
+    End Sub
+
 End Module

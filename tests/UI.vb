@@ -1,5 +1,7 @@
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs test code on one UI thread with a message loop, as the program runs, and answers the
 ''' dialogs that code opens the way a user would.
@@ -52,6 +54,11 @@ Module UI
                                   Next
                               End Sub
         Poll.Start()
+    End Sub
+
+    ''' <summary>Clicks a control such as a picture box, as the mouse would.</summary>
+    Public Sub ClickOn(ByVal Target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Presses the button with this text on the next message box, and returns the message it showed.</summary>
