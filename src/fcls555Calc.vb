@@ -357,9 +357,15 @@ Friend Class fcls555Calc
 				
 				pnlCalc1AstCompVals.Visible = True
 
-                ' Resets the labels and unit list of pnlCalc1AstCompVals to frequency input, and
-                ' clears the data again.
-                CalcFromFreq()
+                ' Lays out the labels and unit list of pnlCalc1AstCompVals for the checked input
+                ' style, and clears the data again.
+                If optCalcFromPeriod.Checked Then
+                    CalcFromPeriod()
+                ElseIf optCalcFromMarkSpace.Checked Then
+                    CalcFromMarkSpace()
+                Else
+                    CalcFromFreq()
+                End If
 
 				Mode = 1
 				

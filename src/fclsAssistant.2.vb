@@ -60,7 +60,7 @@ Partial Friend Class fclsAssistant
 
         Else
             ' Not the first run of a version - check it's not updated it
-            If AllUsers.GetSetting("Options", "AutoUpdate", True) Then
+            If CurrentUser.GetSetting("Options", "AutoUpdate", True) Then
                 ' DateString returns "MM-dd-yyyy", the same format saved to LastUpdate below, so
                 ' both parse with one exact invariant pattern whatever the user's locale.
                 Dim Update As System.DateTime = System.DateTime.ParseExact(DateString, "MM-dd-yyyy", CultureInfo.InvariantCulture)

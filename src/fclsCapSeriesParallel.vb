@@ -75,6 +75,7 @@ Friend Class fclsCapSeriesParallel
     Private Sub ClearData()
         txtValue.Text = ""
         txtTotal.Text = ""
+        Total = 0
         ValuesList.Clear()
         lstValues.Items.Clear()
         txtPreferred.Text = ""
@@ -194,9 +195,10 @@ Friend Class fclsCapSeriesParallel
                 txtRemainder.Text = "Total < Target"
                 txtPreferredRemainder.Text = "N/A"
             Else
-                Dim Rem1 As Decimal = Target - Total
+                ' Series capacitors add like parallel resistors: 1 / (1 / Target - 1 / Total)
+                Dim Rem1 As Decimal = Target * Total / (Total - Target)
                 txtRemainder.Text = Format_Capacitance(Rem1)
-                txtPreferredRemainder.Text = Format_Capacitance(GetResPrefVal(Rem1))
+                txtPreferredRemainder.Text = Format_Capacitance(GetCapPrefVal(Rem1))
             End If
         End If
 
@@ -225,7 +227,7 @@ Friend Class fclsCapSeriesParallel
     Public Overrides Sub Print_Report(Optional ByVal Preview As Boolean = False)
         'Check if we got a result
         If txtTotal.Text = "" Then
-            Call Save_Message()
+            Call Print_Message()
             Exit Sub
         End If
 

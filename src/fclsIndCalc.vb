@@ -377,7 +377,7 @@ Friend Class fclsIndCalc
         If Not Me.lblWarning.Text = "" Then
 
             ' Advise user
-            Assistant.Save_Message()
+            Assistant.Print_Message()
             ' A non-empty warning means the bands do not match the entry, so no report is
             ' produced.
             Exit Sub

@@ -215,6 +215,8 @@ Friend Class fclsPDivider
             ' Any empty field clears both results and shows no error message.
             txtResult1.Text = ""
             txtResult2.Text = ""
+            txtPreferred1.Text = ""
+            txtPreferred2.Text = ""
             Exit Sub
         End If
 
@@ -222,6 +224,8 @@ Friend Class fclsPDivider
         If Not CheckIfNumeric(txtValue1.Text) Or Not CheckIfNumeric(txtValue2.Text) Or Not CheckIfNumeric(txtValue3.Text) Then
             txtResult1.Text = "Invalid Entry!"
             txtResult2.Text = ""
+            txtPreferred1.Text = ""
+            txtPreferred2.Text = ""
             Exit Sub
         End If
         'check if values greater than zero
@@ -230,6 +234,8 @@ Friend Class fclsPDivider
             ' the R mode by V1, and the R1 mode by V2.
             txtResult1.Text = "Error: All values must be > 0"
             txtResult2.Text = ""
+            txtPreferred1.Text = ""
+            txtPreferred2.Text = ""
             Exit Sub
         End If
         'Carry out calculation       
@@ -257,6 +263,8 @@ Friend Class fclsPDivider
             If (Volts_2 >= Volts_1) Then
                 txtResult1.Text = "V1 must be greater than V2"
                 txtResult2.Text = ""
+                txtPreferred1.Text = ""
+                txtPreferred2.Text = ""
                 Exit Sub
             End If
             'Calculate R2 and then R1
@@ -280,6 +288,8 @@ Friend Class fclsPDivider
             If (Volts_2 >= Volts_1) Then
                 txtResult1.Text = "V1 must be greater than V2"
                 txtResult2.Text = ""
+                txtPreferred1.Text = ""
+                txtPreferred2.Text = ""
                 Exit Sub
             End If
             'Calculate R1 
@@ -294,7 +304,7 @@ Friend Class fclsPDivider
     Public Overrides Sub Print_Report(Optional ByVal Preview As Boolean = False)
         ' An empty result means the inputs are incomplete, so there is nothing to report.
         If txtResult1.Text = "" Then
-            Save_Message()
+            Print_Message()
             Exit Sub
         End If
         ' A False header stops the print before any body text is written.

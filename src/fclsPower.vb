@@ -258,7 +258,7 @@ Friend Class fclsPower
     Public Overrides Sub Print_Report(Optional Preview As Boolean = False)
 
         If txtResult.Text = "" Then
-            Save_Message()
+            Print_Message()
             Exit Sub
         End If
 

@@ -179,6 +179,8 @@ Friend Class fclsRCFilterCalc
         txtCalc2C.Text = ""
         txtCalc2CutoffFreq.Text = ""
         txtCalc2R.Text = ""
+        txtCalc2CPreferred.Text = ""
+        txtCalc2RPreferred.Text = ""
         ' Index 2 selects Microfarads, Ohms and Hertz in these lists.
         cboCalc1C.SelectedIndex = 2
         cboCalc1R.SelectedIndex = 2
@@ -211,28 +213,27 @@ Friend Class fclsRCFilterCalc
     ''' </summary>
     Public Sub Save_Body()
 
-        If optCalcFreq.Checked = True Then
-            PrintLine(1, "Formula:", TAB(15), "XC = 1 / (2 * pi * f * C)")
-        Else
-            PrintLine(1, "Formula:", TAB(15), "XL = 2 * pi * f * L")
-        End If
+        PrintLine(1, "Formula:", TAB(15), "Fo = 1 / (2 * pi * R * C)")
         PrintLine(1)
-        PrintLine(1, "Symbols:", TAB(15), "f = Frequency (Units: Hertz)")
+        PrintLine(1, "Symbols:", TAB(15), "Fo = Cut-off Frequency (Units: Hertz)")
+        PrintLine(1, TAB(15), "R = Resistance (Units: Ohms)")
         PrintLine(1, TAB(15), "C = Capacitance (Units: Farads)")
-        PrintLine(1, TAB(15), "L = Inductance (Units: Henrys)")
         PrintLine(1)
         If optCalcFreq.Checked = True Then
             PrintLine(1, "Data:", TAB(15), "Calculate " & optCalcFreq.Text)
-            PrintLine(1, TAB(15), "f = " & txtCalc1C.Text & " " & cboCalc1C.Text)
-            PrintLine(1, TAB(15), "C = " & txtCalc1R.Text & " " & cboCalc1R.Text)
+            PrintLine(1, TAB(15), "C = " & txtCalc1C.Text & " " & cboCalc1C.Text)
+            PrintLine(1, TAB(15), "R = " & txtCalc1R.Text & " " & cboCalc1R.Text)
             PrintLine(1)
-            PrintLine(1, "Result:", TAB(15), "XC = " & txtCalc1CutoffFreq.Text)
+            PrintLine(1, "Result:", TAB(15), "Fo = " & txtCalc1CutoffFreq.Text)
         Else
             PrintLine(1, "Data:", TAB(15), "Calculate " & optCalcCompVals.Text)
-            PrintLine(1, TAB(15), "f = " & txtCalc1C.Text & " " & cboCalc1C.Text)
-            PrintLine(1, TAB(15), "L = " & txtCalc1R.Text & " " & cboCalc1R.Text)
+            PrintLine(1, TAB(15), "Fo = " & txtCalc2CutoffFreq.Text & " " & cboCalc2CutoffFreq.Text)
+            If optCalc2ManualC.Checked Then PrintLine(1, TAB(15), "C = " & txtCalc2CManual.Text & " " & cboCalc2C.Text)
             PrintLine(1)
-            PrintLine(1, "Result:", TAB(15), "XL = " & txtCalc1CutoffFreq.Text)
+            PrintLine(1, "Result:", TAB(15), "R = " & txtCalc2R.Text)
+            PrintLine(1, TAB(15), "R Preferred = " & txtCalc2RPreferred.Text & GetResSeries())
+            If optCalc2AutoC.Checked Then PrintLine(1, TAB(15), "C = " & txtCalc2C.Text)
+            PrintLine(1, TAB(15), "C Preferred = " & txtCalc2CPreferred.Text & GetCapSeries())
         End If
     End Sub
 	

@@ -110,7 +110,7 @@ Friend Class fclsRMSConvert
 
         'Check if valid
         If Not (Assistant.CheckIfNumeric(txtConvertTo.Text)) Or txtConvertTo.Text = "" Then
-            Call Assistant.Save_Message()
+            Call Assistant.Print_Message()
             Exit Sub
         End If
 

@@ -193,7 +193,8 @@ Public Class fclsUpdater
                 stopWatch.Stop()
                 count += 1
                 If count >= 5 Then
-                    speed = 20 * 1024 / (stopWatch.ElapsedMilliseconds / 1000)
+                    ' No speed can be worked out when no time has passed.
+                    If stopWatch.ElapsedMilliseconds > 0 Then speed = 20 * 1024 / (stopWatch.ElapsedMilliseconds / 1000)
                     stopWatch.Reset()
                     count = 0
                 End If

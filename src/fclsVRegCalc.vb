@@ -354,6 +354,7 @@ Friend Class fclsVRegCalc
                 txtCalc2R2Pref.Text = ""
 
                 txtCalc2RegulatorRequired.Text = ""
+                txtCalc2MinVIn.Text = ""
 
                 Exit Sub
 
@@ -383,6 +384,7 @@ Friend Class fclsVRegCalc
                     txtCalc2R2Pref.Text = ""
 
                     txtCalc2RegulatorRequired.Text = ""
+                    txtCalc2MinVIn.Text = ""
 
                     Exit Sub
 
@@ -390,7 +392,9 @@ Friend Class fclsVRegCalc
                     txtCalc2R1.Text = "Not Required"
 
                     txtCalc2R2.Text = "0 Ohms (shorting link)"
+                    txtCalc2R1Pref.Text = ""
                     txtCalc2R2Pref.Text = ""
+                    txtCalc2MinVIn.Text = Assistant.Format_Volts(VOut + 2)
 
                     Exit Sub
                 Else

@@ -195,15 +195,18 @@ Partial Friend Class fclsWheatstone
             '-- Calculate R4 value for balanced bridge
             If txtValue1.Text = "" Or txtValue2.Text = "" Or txtValue3.Text = "" Then
                 txtResult.Text = ""
+                txtPreferred.Text = ""
                 Exit Sub
             End If
             '-- Validate entered data
             If Not CheckIfNumeric(txtValue1.Text) Or Not CheckIfNumeric(txtValue2.Text) Or Not CheckIfNumeric(txtValue3.Text) Then
                 txtResult.Text = "Invalid Data Entered!"
+                txtPreferred.Text = ""
                 Exit Sub
             End If
             If CDec(txtValue1.Text) <= 0 Or CDec(txtValue2.Text) <= 0 Or CDec(txtValue3.Text) <= 0 Then
                 txtResult.Text = "Invalid! Check Values > 0"
+                txtPreferred.Text = ""
                 Exit Sub
             End If
             '-- Convert values to common unitistor value

@@ -19,7 +19,7 @@ Module Program
                    AllUsers.SaveSetting("Options", "RegisteredVersion", Version.Major & "." & Version.Minor)
                    CurrentUser.SaveSetting("Options", "ShowSplashScreen", False)
                    CurrentUser.SaveSetting("Options", "AutoUpdate", False)
-                   AllUsers.SaveSetting("Options", "AutoUpdate", False)
+                   AllUsers.SaveSetting("Options", "LastUpdate", DateString)
                    CurrentUser.SaveSetting("Options", "ConfirmExit", False)
                    Main.Show()
                End Sub)
@@ -38,5 +38,18 @@ Module Program
                    End Try
                End Sub)
     End Sub
+
+    ''' <summary>Saves the calculator's report through its Save button, typing FileName into the Save dialog, and returns the file's text.</summary>
+    Public Function SaveReport(ByVal Child As fclsChildBase, ByVal FileName As String) As String
+        File.Delete(FileName)
+        CurrentUser.SaveSetting("Options", "OpenReportAfterSave", False)
+        UI.WhenShown(Function(d) d.Text = "Save Report",
+                     Sub(d)
+                         d.Controls.OfType(Of ComboBox).First(Function(c) c.Text = Child.Text).Text = FileName
+                         UI.Click(d, "Save")
+                     End Sub)
+        Child.Save_Report()
+        Return File.ReadAllText(FileName)
+    End Function
 
 End Module

@@ -4,20 +4,13 @@ Public Class ReportTests
     <Fact>
     Public Sub SaveWritesTheReportThatViewLastReportOpens()
         Dim FileName As String = Path.Combine(Path.GetTempPath, "Ohms Law Report.txt")
-        File.Delete(FileName)
+        Dim Report As String = Nothing
         Calculator(Of fclsOhmsLaw)(Function() Main.mnuOhmsLaw,
             Sub(f)
-                CurrentUser.SaveSetting("Options", "OpenReportAfterSave", False)
                 f.txtValue1.Text = "0.01"
                 f.txtValue2.Text = "4700"
-                UI.WhenShown(Function(d) d.Text = "Save Report",
-                             Sub(d)
-                                 d.Controls.OfType(Of ComboBox).First(Function(c) c.Text = f.Text).Text = FileName
-                                 UI.Click(d, "Save")
-                             End Sub)
-                f.cmdSave.PerformClick()
+                Report = SaveReport(f, FileName)
             End Sub)
-        Dim Report As String = File.ReadAllText(FileName)
         Assert.StartsWith("Electronics Assistant V" & CurrentVersion & " Calculation Report", Report)
         Assert.Contains("Ohms Law Calculator", Report)
         Assert.Contains("47 V", Report)

@@ -27,13 +27,14 @@ Module UI
             Ready.WaitOne()
         End If
         Dim Failure As Exception = Nothing
-        Marshal.Invoke(Sub()
-                           Try
-                               Action()
-                           Catch ex As Exception
-                               Failure = ex
-                           End Try
-                       End Sub)
+        Dim Pending = Marshal.BeginInvoke(Sub()
+                                           Try
+                                               Action()
+                                           Catch ex As Exception
+                                               Failure = ex
+                                           End Try
+                                       End Sub)
+        If Not Pending.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("The window did not answer within a minute")
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
