@@ -7,12 +7,10 @@ Module Program
         End Get
     End Property
 
-    Private Started As Boolean
-
+    ''' <summary>Shows the main window unless it is open; after it has closed (as an update closes it) a new one starts.</summary>
     Public Sub Start()
-        If Started Then Return
-        Started = True
         UI.Run(Sub()
+                   If Main.Visible Then Return
                    Dim Version As Version = GetType(fclsAssistant).Assembly.GetName().Version
                    AllUsers.GetSetting("Options", "RegisteredVersion", "")
                    CurrentUser.GetSetting("Options", "ShowSplashScreen", True)
