@@ -1,0 +1,35 @@
+''' <summary>The report that printing builds from a calculator, with no printer chosen.</summary>
+Public Class PrintingTests
+
+    <Fact>
+    Public Sub PrintBuildsTheReportThenAsksForAPrinterAndStopsOnCancel()
+        Dim TempFile As String = Environment.GetEnvironmentVariable("TEMP") & "\EAPrint.tmp"
+        Dim Report As String = Nothing
+        Dim Message As String = Nothing
+        Calculator(Of fclsPower)(Function() Main.mnuPower,
+            Sub(f)
+                CurrentUser.SaveSetting("Options", "ConfirmPrint", False)
+                CurrentUser.SaveSetting("Options", "PrinterName", "")
+                f.txtValue1.Text = "5"
+                f.txtValue2.Text = "2"
+                UI.WhenShown(Function(d) d.GetType.Name = "MessageBoxForm",
+                             Sub(d)
+                                 Report = File.ReadAllText(TempFile)
+                                 Message = d.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+                                 UI.Click(d, "Cancel")
+                             End Sub)
+                f.cmdPrint.PerformClick()
+            End Sub)
+        For Wait As Integer = 1 To 50
+            If Message IsNot Nothing AndAlso Not File.Exists(TempFile) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.StartsWith("No printer selected", Message)
+        Assert.StartsWith("Electronics Assistant V" & CurrentVersion & " Calculation Report", Report)
+        Assert.Contains("Power Calculator", Report)
+        Assert.Contains("10 W", Report)
+        Assert.False(File.Exists(TempFile))
+        UI.Run(Sub() Assert.Equal("Use the menus to select the required calculator", Main.tslblSelectCalc.Text))
+    End Sub
+
+End Class
