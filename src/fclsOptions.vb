@@ -286,9 +286,7 @@ Friend Class fclsOptions
             If .ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 txtPath.Text = .FileName
                 ' try to determine name from filename
-                Dim StartPos As Integer = InStrRev(.FileName, "\") + 1
-                Dim Length As Integer = InStrRev(.FileName, ".") - StartPos
-                txtName.Text = Mid(.FileName, StartPos, Length)
+                txtName.Text = IO.Path.GetFileNameWithoutExtension(.FileName)
                 picIcon.Image = SetIcon(.FileName)
             End If
         End With

@@ -7,10 +7,20 @@ Module Program
         End Get
     End Property
 
-    ''' <summary>Shows the main window unless it is open; after it has closed (as an update closes it) a new one starts.</summary>
+    Private Seeded As Boolean
+
+    ''' <summary>
+    ''' Shows the main window unless it is open; after it has closed (as an update closes it) a new
+    ''' one starts, as at the program's next start. The settings are seeded before the first start only.
+    ''' </summary>
     Public Sub Start()
         UI.Run(Sub()
                    If Main.Visible Then Return
+                   If Seeded Then
+                       Main.Show()
+                       Return
+                   End If
+                   Seeded = True
                    Dim Version As Version = GetType(fclsAssistant).Assembly.GetName().Version
                    AllUsers.GetSetting("Options", "RegisteredVersion", "")
                    CurrentUser.GetSetting("Options", "ShowSplashScreen", True)
