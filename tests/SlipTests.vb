@@ -132,6 +132,8 @@ Public Class SlipTests
                    Dim Second As New fclsAssistant
                    Second.Show()
                    Second.Close()
+                   UI.Forget()
+                   Assert.Null(Message())
                    Assert.Equal("01-01-2012", AllUsers.GetSetting("Options", "LastUpdate", ""))
                End Sub)
     End Sub

@@ -48,13 +48,24 @@ Module UI
                                   For Each Open As Form In Application.OpenForms
                                       If Open.Visible AndAlso Match(Open) Then
                                           Poll.Stop()
-                                          Poll.Dispose()
+                                          Waiting.Remove(Poll)
                                           Respond(Open)
                                           Exit For
                                       End If
                                   Next
                               End Sub
+        Waiting.Add(Poll)
         Poll.Start()
+    End Sub
+
+    Private ReadOnly Waiting As New List(Of Windows.Forms.Timer)
+
+    ''' <summary>Stops waiting for the windows that did not open, so no later test's window is answered.</summary>
+    Public Sub Forget()
+        For Each Poll In Waiting
+            Poll.Stop()
+        Next
+        Waiting.Clear()
     End Sub
 
     ''' <summary>Clicks a control such as a picture box, as the mouse would.</summary>
