@@ -353,7 +353,7 @@ Module Assistant
     ''' <summary>Opens the page in the default web browser.</summary>
     Public Sub OpenURL(ByVal URL As String)
         Try
-            Process.Start(URL)
+            ShellOpen(URL)
         Catch ex As Exception
             MsgBox("Unable to open " & URL & ". Check that a web browser is installed.", MsgBoxStyle.Exclamation, "Open Web Page")
         End Try
@@ -363,13 +363,23 @@ Module Assistant
     Public Sub OpenFile(ByVal FileName As String, ByVal EditorPath As String)
         Try
             If String.IsNullOrEmpty(EditorPath) Then
-                Process.Start(FileName)
+                ShellOpen(FileName)
             Else
                 Process.Start(EditorPath, """" & FileName & """")
             End If
         Catch ex As Exception
             MsgBox("Unable to open " & FileName & ". Check the text editor path in the options dialog.", MsgBoxStyle.Exclamation, "Open Report")
         End Try
+    End Sub
+
+    ''' <summary>Opens a page or document with the program the desktop associates with it.</summary>
+    Private Sub ShellOpen(ByVal Target As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            ' Mono hands no page or document on to that program itself; xdg-open does.
+            Process.Start("xdg-open", """" & Target & """")
+        Else
+            Process.Start(Target)
+        End If
     End Sub
 
     ''' <summary>Opens the author's feedback page in fclsBrowser, naming the version and the active calculator.</summary>

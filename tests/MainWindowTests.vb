@@ -239,6 +239,7 @@ Public Class MainWindowTests
                    Main.RunUserApp(3)
                    Assert.StartsWith("Unable to open application Nothing", Message())
                    CurrentUser.SaveSetting("Options", "UseDefaultTextEditor", True)
+                   AllUsers.SaveSetting("Options", "CalcPath", Environment.SystemDirectory & "\calc.exe")
                End Sub)
         Assert.Equal("", Ran())
     End Sub

@@ -38,7 +38,7 @@ Module Program
         Start()
         UI.Run(Sub()
                    Item().PerformClick()
-                   Dim Child As T = Main.MdiChildren.OfType(Of T).Single
+                   Dim Child As T = CType(Main.ActiveMdiChild, T)
                    Try
                        Check(Child)
                    Finally

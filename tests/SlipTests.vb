@@ -135,6 +135,7 @@ Public Class SlipTests
                    UI.Forget()
                    Assert.Null(Message())
                    Assert.Equal("01-01-2012", AllUsers.GetSetting("Options", "LastUpdate", ""))
+                   AllUsers.SaveSetting("Options", "LastUpdate", DateString)
                End Sub)
     End Sub
 
