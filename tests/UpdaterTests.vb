@@ -34,8 +34,8 @@ Public Class UpdaterTests
         Dim Marker As String = Path.Combine(Path.GetTempPath, "EAUpdateRan")
         Directory.CreateDirectory(Folder)
         File.Delete(Marker)
-        ' Large enough for many reads, so the download speed is worked out along the way.
-        File.WriteAllBytes(Path.Combine(Folder, "update.bin"), New Byte(299999) {})
+        ' Large enough that some five reads take under a millisecond, where no speed can be worked out.
+        File.WriteAllBytes(Path.Combine(Folder, "update.bin"), New Byte(4999999) {})
         File.WriteAllText(Path.Combine(Folder, "assistupd.xml"),
             "<update><version>9.9</version><file>update.bin</file><run>../../../../../../../../bin/touch</run><arguments>" & Marker & "</arguments></update>")
         Dim Port As Integer = FreePort()
@@ -45,7 +45,7 @@ Public Class UpdaterTests
             Dim Message As String = CheckForUpdate(Port, True)
             Assert.StartsWith("Download complete", Message)
             Assert.True(UpdateReady)
-            Assert.Equal(300000L, New FileInfo(UpdatePath & "update.bin").Length)
+            Assert.Equal(5000000L, New FileInfo(UpdatePath & "update.bin").Length)
             UI.Run(Sub() Assert.False(Main.Visible))
             Threading.Thread.Sleep(1000)
             Assert.True(File.Exists(Marker))
