@@ -5,26 +5,21 @@ Public Class PrintingTests
     Public Sub PrintBuildsTheReportThenAsksForAPrinterAndStopsOnCancel()
         Dim TempFile As String = Environment.GetEnvironmentVariable("TEMP") & "\EAPrint.tmp"
         Dim Report As String = Nothing
-        Dim Message As String = Nothing
+        Dim Message As Func(Of String) = Nothing
         Calculator(Of fclsPower)(Function() Main.mnuPower,
             Sub(f)
                 CurrentUser.SaveSetting("Options", "ConfirmPrint", False)
                 CurrentUser.SaveSetting("Options", "PrinterName", "")
                 f.txtValue1.Text = "5"
                 f.txtValue2.Text = "2"
-                UI.WhenShown(Function(d) d.GetType.Name = "MessageBoxForm",
-                             Sub(d)
-                                 Report = File.ReadAllText(TempFile)
-                                 Message = d.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
-                                 UI.Click(d, "Cancel")
-                             End Sub)
+                Message = UI.AnswerMessage("Cancel", Sub() Report = File.ReadAllText(TempFile))
                 f.cmdPrint.PerformClick()
             End Sub)
         For Wait As Integer = 1 To 50
-            If Message IsNot Nothing AndAlso Not File.Exists(TempFile) Then Exit For
+            If Message() IsNot Nothing AndAlso Not File.Exists(TempFile) Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Assert.StartsWith("No printer selected", Message)
+        Assert.StartsWith("No printer selected", Message())
         Assert.StartsWith("Electronics Assistant V" & CurrentVersion & " Calculation Report", Report)
         Assert.Contains("Power Calculator", Report)
         Assert.Contains("10 W", Report)

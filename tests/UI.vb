@@ -73,12 +73,16 @@ Module UI
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Presses the button with this text on the next message box, and returns the message it showed.</summary>
-    Public Function AnswerMessage(ByVal Button As String) As Func(Of String)
+    ''' <summary>
+    ''' Presses the button with this text on the next message box, after Seen when one is given, and
+    ''' returns the message it showed.
+    ''' </summary>
+    Public Function AnswerMessage(ByVal Button As String, Optional ByVal Seen As Action = Nothing) As Func(Of String)
         Dim Message As String = Nothing
         WhenShown(Function(f) f.GetType.Name = "MessageBoxForm",
                   Sub(f)
                       Message = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)
+                      Seen?.Invoke()
                       Click(f, Button)
                   End Sub)
         Return Function() Message
