@@ -418,8 +418,8 @@ Partial Friend Class fclsAssistant
         If ActiveMdiChild Is Nothing Then Exit Sub
         If TypeOf ActiveMdiChild.ActiveControl Is TextBox Then
             Dim ClipText As System.Windows.Forms.IDataObject = Clipboard.GetDataObject()
-            ' Clipboard contents with no text format are ignored.
-            If Not ClipText.GetDataPresent(DataFormats.Text) Then Exit Sub
+            ' An empty clipboard, or contents with no text format, are ignored.
+            If ClipText Is Nothing OrElse Not ClipText.GetDataPresent(DataFormats.Text) Then Exit Sub
             ' This mirrors copy and cut: with no selection the pasted text replaces the whole box,
             ' otherwise just the selection.
             If CType(ActiveMdiChild.ActiveControl, TextBox).SelectionLength = 0 Then

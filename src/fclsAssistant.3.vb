@@ -104,10 +104,10 @@ Partial Friend Class fclsAssistant
         Static ThisProc As Process = Nothing
         If ThisProc IsNot Nothing Then
             Try
-                AppActivate(ThisProc.Id)
+                If ThisProc.HasExited Then ThisProc = Nothing Else AppActivate(ThisProc.Id)
             Catch ex As Exception
-                ' AppActivate throws once the process has exited; clearing the reference lets the
-                ' next block start a fresh copy.
+                ' A process that has exited, or that AppActivate can't reach, is cleared, which lets
+                ' the next block start a fresh copy.
                 ThisProc = Nothing
             End Try
         End If
@@ -207,7 +207,7 @@ Partial Friend Class fclsAssistant
         'try to activate the app if already running
         If ThisProc(AppNo - 1) IsNot Nothing Then
             Try
-                AppActivate(ThisProc(AppNo - 1).Id)
+                If ThisProc(AppNo - 1).HasExited Then ThisProc(AppNo - 1) = Nothing Else AppActivate(ThisProc(AppNo - 1).Id)
             Catch ex As Exception
                 ThisProc(AppNo - 1) = Nothing
             End Try

@@ -194,8 +194,8 @@ Friend Class fclsCapCalc
                 txtResult.Text = vbNullString
             Else
                 result = Units_Capacitance(CDec(txtValueCode.Text), cboValue.SelectedIndex + 2)
-                ' Scales the converted value by 10^12 before the digits are counted.
-                result = CDec(result * 10 ^ 12)
+                ' Scales the converted value to whole picofarads before the digits are counted.
+                result = Int(CDec(result * 10 ^ 12))
                 ' Str puts a leading space before a non-negative number, so its length is digit
                 ' count + 1. One digit, or more than 11, gives "---".
                 If Len(Str(result)) < 3 Or Len(Str(result)) > 12 Then

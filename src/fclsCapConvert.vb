@@ -69,7 +69,8 @@ Friend Class fclsCapConvert
                 Case 4
                     Value = Value * 1000000000000.0#
             End Select 'Value is now in desired units
-            txtConvertTo.Text = CStr(Value)
+            ' Shown without the trailing zeros that the farad value's decimal places leave.
+            txtConvertTo.Text = Value.ToString("0.############################")
         End If
     End Sub
 

@@ -30,7 +30,7 @@ Friend Class fclsCapSeriesParallel
 
     Private Sub cmdAdd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAdd.Click
         Const Msg1 As String = "Invalid value! Total remains unchanged."
-        Const Title As String = "Series / Parallel Resistors"
+        Const Title As String = "Series / Parallel Capacitors"
 
         'Check the value is numeric and positive
         If txtValue.Text = "" Then 'Blank

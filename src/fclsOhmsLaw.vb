@@ -187,10 +187,13 @@ Friend Class fclsOhmsLaw
         ' CheckIfNumeric accepted.
         If txtValue1.Text = "" Or txtValue2.Text = "" Then
             txtResult.Text = ""
+            txtPreferred.Text = ""
         ElseIf Not CheckIfNumeric(txtValue1.Text) Or Not CheckIfNumeric(txtValue2.Text) Then
             txtResult.Text = "Invalid Entry"
+            txtPreferred.Text = ""
         ElseIf CDec(txtValue1.Text) <= 0 Or CDec(txtValue2.Text) <= 0 Then
             txtResult.Text = "Invalid Entry" 'Don't allow negative resistances!!
+            txtPreferred.Text = ""
         Else
             If optV.Checked Then 'calculate V
                 'V = I * R
@@ -204,7 +207,7 @@ Friend Class fclsOhmsLaw
                 'R = V / I
                 Calc = (Units_CurrentVoltage(CDec(txtValue1.Text), cboValue1.SelectedIndex) / Units_CurrentVoltage(CDec(txtValue2.Text), cboValue2.SelectedIndex))
                 txtResult.Text = Format_Resistance(Calc)
-                ' This is only updated here, and the box is hidden for V and I.
+                ' This is only set here (the error branches clear it), and the box is hidden for V and I.
                 txtPreferred.Text = Format_Resistance(GetResPrefVal(Calc))
             End If
         End If

@@ -242,8 +242,8 @@ Friend Class fclsReactance
     Public Overrides Sub Hide_InfoPanel()
         If Me.WindowState = FormWindowState.Minimized Then Me.WindowState = FormWindowState.Normal
         ' 537 is the 521 client width plus a 16-pixel border, so 327 leaves a client width of 311.
-        ' The frame at x = 311 falls just outside the window while staying visible.
+        ' The frame at x = 311 falls just outside the window and is hidden.
         Me.Width = 327
-        fraInfo.Visible = True
+        fraInfo.Visible = False
     End Sub
 End Class

@@ -273,14 +273,22 @@ Friend Class fclsResCalc
 
             ' Handle resistance less than 0.1 ohm Error
             If resvalue < 1 Then
-                ' Values that never enter the loop keep their fraction. Below 10 they are scaled
-                ' up to two digits with gold (x0.1) or silver (x0.01). Examples: 4.7 becomes 47
-                ' with gold, 0.47 becomes 47 with silver.
+                ' Values that never enter the loop are scaled up to two digits with gold (x0.1)
+                ' or silver (x0.01) below 10, then rounded below. Examples: 4.7 becomes 47 with
+                ' gold, 0.47 becomes 47 with silver.
                 resvalue = resvalue * 100
                 gBandMultiplierValue = 11
             ElseIf resvalue < 10 Then
                 resvalue = resvalue * 10
                 gBandMultiplierValue = 10
+            End If
+
+            ' Rounded as in the loop; 99.6 becomes 100, which carries to 10 with the next
+            ' multiplier: silver to gold, gold to black, otherwise one step up.
+            resvalue = System.Math.Round(resvalue)
+            If resvalue = 100 Then
+                resvalue = 10
+                gBandMultiplierValue = If(gBandMultiplierValue = 11, 10, If(gBandMultiplierValue = 10, 0, gBandMultiplierValue + 1))
             End If
 
             ' Calculate the first band colour
@@ -320,6 +328,13 @@ Friend Class fclsResCalc
             ElseIf resvalue < 100 Then
                 resvalue = resvalue * 10
                 gBandMultiplierValue = 10
+            End If
+
+            ' Rounded and carried as in 4-band mode, so 999.6 becomes 100 with multiplier 1.
+            resvalue = System.Math.Round(resvalue)
+            If resvalue = 1000 Then
+                resvalue = 100
+                gBandMultiplierValue = If(gBandMultiplierValue = 11, 10, If(gBandMultiplierValue = 10, 0, gBandMultiplierValue + 1))
             End If
 
             ' Calculate the first and second band colours

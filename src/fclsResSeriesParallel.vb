@@ -140,6 +140,8 @@ Friend Class fclsResSeriesParallel
 
         txtTotal.Text = ""
 
+        Total = 0
+
         ValuesList.Clear() 'Empty list of resistor values
 
         lstValues.Items.Clear()

@@ -151,9 +151,9 @@ Partial Friend Class fclsWheatstone
             txtPreferred.Visible = True
             txtValue5.Visible = False
             cboValue5.Visible = False
-            lblResult.Top = 193
+            lblResult.Top = lblEnterVal4.Top
             lblResult.Text = "R4 ="
-            txtResult.Top = 190
+            txtResult.Top = txtValue4.Top
         End If
     End Sub
 
@@ -170,10 +170,10 @@ Partial Friend Class fclsWheatstone
             txtPreferred.Visible = False
             txtValue5.Visible = True
             cboValue5.Visible = True
-            ' Puts the result row back below the V row, at its designer position.
-            lblResult.Top = 245
+            ' Puts the result row back one row below the V row, at its designer position.
+            lblResult.Top = 2 * lblEnterVal5.Top - lblEnterVal4.Top
             lblResult.Text = "Vbridge ="
-            txtResult.Top = 242
+            txtResult.Top = 2 * txtValue5.Top - txtValue4.Top
         End If
     End Sub
 

@@ -25,6 +25,12 @@ Public Class CalculatorTests
                 f.txtValueCode.Text = "103"
                 Assert.Equal("10 nF", f.txtResult.Text)
                 Assert.Equal("+/- 5%", f.txtTolerance.Text)
+                f.optValue.Checked = True
+                Assert.Equal("Picofarads", f.cboValue.Text)
+                f.txtValueCode.Text = "12.5"
+                Assert.Equal("120", f.txtResult.Text)
+                f.txtValueCode.Text = "4.7"
+                Assert.Equal("---", f.txtResult.Text)
             End Sub)
     End Sub
 
@@ -44,7 +50,7 @@ Public Class CalculatorTests
         Calculator(Of fclsCapConvert)(Function() Main.mnuCapConvert,
             Sub(f)
                 f.txtConvertFrom.Text = "4.7"
-                Assert.Equal(4700D, CDec(f.txtConvertTo.Text))
+                Assert.Equal("4700", f.txtConvertTo.Text)
                 Assert.Equal("4.7 uF", f.txtConvertToPref.Text)
             End Sub)
     End Sub
@@ -59,6 +65,15 @@ Public Class CalculatorTests
                 Next
                 Assert.Equal("5 uF", f.txtTotal.Text)
                 Assert.Equal("5.1 uF", f.txtPreferred.Text)
+                Dim Title As String = Nothing
+                UI.WhenShown(Function(m) m.GetType.Name = "MessageBoxForm",
+                             Sub(m)
+                                 Title = m.Text
+                                 UI.Click(m, "OK")
+                             End Sub)
+                f.txtValue.Text = "abc"
+                f.cmdAdd.PerformClick()
+                Assert.Equal("Series / Parallel Capacitors", Title)
             End Sub)
     End Sub
 
@@ -78,6 +93,12 @@ Public Class CalculatorTests
                 f.cboValue.SelectedIndex = 0
                 f.txtValue.Text = "4.7"
                 Assert.Equal({Color.Yellow, Color.Magenta, Color.Red}, {f.picBand1.BackColor, f.picBand2.BackColor, f.picBandMult.BackColor})
+                ' Rounded up to 100 after the gold or silver step: 10 uH, then 1 uH.
+                f.cboValue.SelectedIndex = 1
+                f.txtValue.Text = "9.96"
+                Assert.Equal({Color.Brown, Color.Black, Color.Black}, {f.picBand1.BackColor, f.picBand2.BackColor, f.picBandMult.BackColor})
+                f.txtValue.Text = "0.996"
+                Assert.Equal({Color.Brown, Color.Black, Color.Olive}, {f.picBand1.BackColor, f.picBand2.BackColor, f.picBandMult.BackColor})
             End Sub)
     End Sub
 
@@ -93,7 +114,7 @@ Public Class CalculatorTests
     End Sub
 
     <Fact>
-    Public Sub OhmsLawVoltage()
+    Public Sub OhmsLawVoltageAndResistance()
         Calculator(Of fclsOhmsLaw)(Function() Main.mnuOhmsLaw,
             Sub(f)
                 f.cboValue1.SelectedIndex = 1
@@ -101,6 +122,13 @@ Public Class CalculatorTests
                 f.cboValue2.SelectedIndex = 1
                 f.txtValue2.Text = "4.7"
                 Assert.Equal("47 V", f.txtResult.Text)
+                f.optR.Checked = True
+                f.txtValue1.Text = "12"
+                f.cboValue2.SelectedIndex = 1
+                f.txtValue2.Text = "3.5"
+                Assert.Equal("3.3 kOhms", f.txtPreferred.Text)
+                f.txtValue2.Text = "-3.5"
+                Assert.Equal("", f.txtPreferred.Text)
             End Sub)
     End Sub
 
@@ -151,6 +179,12 @@ Public Class CalculatorTests
                 f.txtFreq.Text = "1000"
                 f.txtCorL.Text = "1"
                 Assert.Equal("159.155 Ohms", f.txtResult.Text)
+                Main.mnuShowInfoPanels.PerformClick()
+                Try
+                    Assert.False(f.fraInfo.Visible)
+                Finally
+                    Main.mnuShowInfoPanels.PerformClick()
+                End Try
             End Sub)
     End Sub
 
@@ -161,6 +195,12 @@ Public Class CalculatorTests
                 f.txtValue.Text = "4.7"
                 Assert.Equal({Color.Yellow, Color.Magenta, Color.Red}, {f.picBand1.BackColor, f.picBand2.BackColor, f.picBand3.BackColor})
                 Assert.Equal("4.7 kOhms", f.txtPreferred.Text)
+                f.cboValue.SelectedIndex = 2
+                f.txtValue.Text = "99.6"
+                Assert.Equal({Color.Brown, Color.Black, Color.Brown}, {f.picBand1.BackColor, f.picBand2.BackColor, f.picBand3.BackColor})
+                f.opt5Band.Checked = True
+                f.txtValue.Text = "999.6"
+                Assert.Equal({Color.Brown, Color.Black, Color.Black, Color.Brown}, {f.picBand1.BackColor, f.picBand2.BackColor, f.picBand3.BackColor, f.picBand4.BackColor})
             End Sub)
     End Sub
 
@@ -174,6 +214,9 @@ Public Class CalculatorTests
                 Next
                 Assert.Equal("320 Ohms", f.txtTotal.Text)
                 Assert.Equal("330 Ohms", f.txtPreferred.Text)
+                f.cmdClear.PerformClick()
+                f.txtTarget.Text = "4.7"
+                Assert.Equal("", f.txtError.Text & f.txtRemainder.Text)
             End Sub)
     End Sub
 
@@ -197,6 +240,11 @@ Public Class CalculatorTests
                 f.txtValue3.Text = "5000"
                 Assert.Equal("10 kOhms", f.txtResult.Text)
                 Assert.Equal("10 kOhms", f.txtPreferred.Text)
+                ' The result row stands in row 4 for R4, and below the V row, inside the window, for the bridge voltage.
+                Assert.Equal(f.txtValue4.Top, f.txtResult.Top)
+                f.optVbridge.Checked = True
+                Assert.InRange(f.lblResult.Top, f.lblEnterVal5.Bottom, f.ClientSize.Height - f.lblResult.Height)
+                Assert.InRange(f.txtResult.Top, f.txtValue5.Bottom, f.ClientSize.Height - f.txtResult.Height \ 2)
             End Sub)
     End Sub
 

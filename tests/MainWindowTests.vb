@@ -132,6 +132,9 @@ Public Class MainWindowTests
             Sub(f)
                 f.txtValue1.Text = "12"
                 f.ActiveControl = f.txtValue1
+                Clipboard.Clear()
+                Main.mnuPaste.PerformClick()
+                Assert.Equal("12", f.txtValue1.Text)
                 Main.mnuCut.PerformClick()
                 Assert.Equal("", f.txtValue1.Text)
                 f.ActiveControl = f.txtValue2
@@ -242,6 +245,43 @@ Public Class MainWindowTests
                    AllUsers.SaveSetting("Options", "CalcPath", Environment.SystemDirectory & "\calc.exe")
                End Sub)
         Assert.Equal("", Ran())
+    End Sub
+
+    <Fact>
+    Public Sub LaunchedProgramsStartAgainOnceTheyHaveExited()
+        Dim Script As String = Path.Combine(Path.GetTempPath, "EALaunched.sh")
+        Dim Runs As String = Path.Combine(Path.GetTempPath, "EALaunched.txt")
+        File.WriteAllText(Script, "#!/bin/sh" & vbLf & "echo run >> """ & Runs & """" & vbLf)
+        Process.Start("chmod", "+x """ & Script & """").WaitForExit()
+        File.Delete(Runs)
+        ' Clicks the launch item and waits until the script has written its line and exited.
+        Dim Launch = Sub(Item As Func(Of ToolStripItem), Count As Integer)
+                         UI.Run(Sub() Item().PerformClick())
+                         For Wait As Integer = 1 To 50
+                             If File.Exists(Runs) AndAlso File.ReadAllLines(Runs).Length >= Count Then Exit For
+                             Threading.Thread.Sleep(100)
+                         Next
+                         Threading.Thread.Sleep(500)
+                         Assert.Equal(Count, File.ReadAllLines(Runs).Length)
+                     End Sub
+        WithOptions(Sub(f)
+                        f.txtCalcPath.Text = Script
+                        f.chkUserApp3.Checked = True
+                        f.txtUserApp3Path.Text = Script
+                        f.txtUserApp3Name.Text = "Script"
+                        UI.Click(f, "OK")
+                    End Sub)
+        Try
+            Launch(Function() Main.tsbUserApp3, 1)
+            Launch(Function() Main.mnuUserApp3, 2)
+            Launch(Function() Main.mnuLaunchCalculator, 3)
+            Launch(Function() Main.tsbCalculator, 4)
+        Finally
+            UI.Run(Sub()
+                       AllUsers.SaveSetting("Options", "CalcPath", Environment.SystemDirectory & "\calc.exe")
+                       CurrentUser.SaveSetting("UserApps", "App3Enabled", False)
+                   End Sub)
+        End Try
     End Sub
 
     <Fact>
