@@ -41,6 +41,14 @@ Module Assistant
         Tolerance = 6
     End Enum
 
+    ''' <summary>
+    ''' The multiplier band one step (x10) up in the resistor and inductor codes: silver (11) to
+    ''' gold (10), gold to black (0), any other colour to the next.
+    ''' </summary>
+    Public Function NextMultiplierBand(ByVal Band As Integer) As Integer
+        Return If(Band = 11, 10, If(Band = 10, 0, Band + 1))
+    End Function
+
     ' Powers of a thousand from pico to giga; index 4 is the base unit.
     Private ReadOnly Prefixes() As String = {"p", "n", "u", "m", "", "k", "M", "G"}
     Private ReadOnly Multipliers() As Decimal = {0.000000000001D, 0.000000001D, 0.000001D, 0.001D, 1D, 1000D, 1000000D, 1000000000D}

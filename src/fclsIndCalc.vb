@@ -244,8 +244,7 @@ Friend Class fclsIndCalc
         Value = CInt(Value)
         Do Until Value < 100
             Value = Value / 10
-            ' One step up from silver (11) is gold (10), and from gold is black (0).
-            Me.gBandMultiplierValue = If(Me.gBandMultiplierValue = 11, 10, If(Me.gBandMultiplierValue = 10, 0, Me.gBandMultiplierValue + 1))
+            Me.gBandMultiplierValue = NextMultiplierBand(Me.gBandMultiplierValue)
         Loop
 
         ' Band 1 is the tens digit and band 2 the units digit of the two-digit value, so 47 gives

@@ -288,7 +288,7 @@ Friend Class fclsResCalc
             resvalue = System.Math.Round(resvalue)
             If resvalue = 100 Then
                 resvalue = 10
-                gBandMultiplierValue = If(gBandMultiplierValue = 11, 10, If(gBandMultiplierValue = 10, 0, gBandMultiplierValue + 1))
+                gBandMultiplierValue = NextMultiplierBand(gBandMultiplierValue)
             End If
 
             ' Calculate the first band colour
@@ -334,7 +334,7 @@ Friend Class fclsResCalc
             resvalue = System.Math.Round(resvalue)
             If resvalue = 1000 Then
                 resvalue = 100
-                gBandMultiplierValue = If(gBandMultiplierValue = 11, 10, If(gBandMultiplierValue = 10, 0, gBandMultiplierValue + 1))
+                gBandMultiplierValue = NextMultiplierBand(gBandMultiplierValue)
             End If
 
             ' Calculate the first and second band colours
