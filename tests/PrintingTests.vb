@@ -15,8 +15,10 @@ Public Class PrintingTests
                 Message = UI.AnswerMessage("Cancel", Sub() Report = File.ReadAllText(TempFile))
                 f.cmdPrint.PerformClick()
             End Sub)
+        Dim Status As String = Nothing
         For Wait As Integer = 1 To 50
-            If Message() IsNot Nothing AndAlso Not File.Exists(TempFile) Then Exit For
+            UI.Run(Sub() Status = Main.tslblSelectCalc.Text)
+            If Message() IsNot Nothing AndAlso Not File.Exists(TempFile) AndAlso Status = "Use the menus to select the required calculator" Then Exit For
             Threading.Thread.Sleep(100)
         Next
         Assert.StartsWith("No printer selected", Message())
@@ -24,7 +26,7 @@ Public Class PrintingTests
         Assert.Contains("Power Calculator", Report)
         Assert.Contains("10 W", Report)
         Assert.False(File.Exists(TempFile))
-        UI.Run(Sub() Assert.Equal("Use the menus to select the required calculator", Main.tslblSelectCalc.Text))
+        Assert.Equal("Use the menus to select the required calculator", Status)
     End Sub
 
 End Class

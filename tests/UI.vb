@@ -14,17 +14,25 @@ Module UI
     Public Sub Run(ByVal Action As Action)
         If Marshal Is Nothing Then
             Dim Ready As New ManualResetEvent(False)
+            Dim StartFailure As Exception = Nothing
             Dim Thread As New Thread(Sub()
-                                         Marshal = New Control
-                                         Marshal.CreateControl()
-                                         Dim Handle = Marshal.Handle
-                                         Ready.Set()
-                                         Application.Run()
+                                         Try
+                                             Marshal = New Control
+                                             Marshal.CreateControl()
+                                             Dim Handle = Marshal.Handle
+                                         Catch ex As Exception
+                                             StartFailure = ex
+                                             Marshal = Nothing
+                                         Finally
+                                             Ready.Set()
+                                         End Try
+                                         If StartFailure Is Nothing Then Application.Run()
                                      End Sub)
             Thread.SetApartmentState(ApartmentState.STA)
             Thread.IsBackground = True
             Thread.Start()
             Ready.WaitOne()
+            If StartFailure IsNot Nothing Then Throw New Exception("The UI thread did not start: " & StartFailure.Message, StartFailure)
         End If
         Dim Failure As Exception = Nothing
         Dim Pending = Marshal.BeginInvoke(Sub()
