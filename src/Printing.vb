@@ -121,7 +121,7 @@ Module Printing
             End If
         Catch ex As Exception
             MsgBox("Unable to print, check selected printer is available", vbExclamation, "Printing Error")
-            Exit Sub
+            GoTo Finished
         End Try
 
 Finished:
@@ -179,6 +179,7 @@ Finished:
         yPos = TopMargin + Fnt.GetHeight(e.Graphics)
         e.Graphics.DrawString(tmpLine, Fnt, Brushes.Black, xPos, yPos, New StringFormat)
 
+        Fnt.Dispose()
         Fnt = New Font("Lucida Console", 11, FontStyle.Regular)
 
         Do
@@ -193,6 +194,7 @@ Finished:
         Loop
 
         tmpPrn.Close()
+        Fnt.Dispose()
 
     End Sub
 
