@@ -60,7 +60,7 @@ Public Class Registry
         Subkey = "SOFTWARE\Jalrodex\Electronics Assistant\" & Subkey
 
         If AllUsers Then
-            RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Subkey, True)
+            RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Subkey, False)
         Else
             RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Subkey, True)
         End If
