@@ -2,8 +2,8 @@ Imports System.io
 
 ''' <summary>
 ''' Settings live in one XML file as a DataSet: one DataTable per section, each with Key and Value
-''' string columns. The file is loaded by the first GetSetting and kept in memory; every save
-''' rewrites the whole file.
+''' string columns. The file is loaded by the first GetSetting or SaveSetting and kept in memory;
+''' every save rewrites the whole file.
 ''' </summary>
 Public Class XMLSettings
 
@@ -34,11 +34,17 @@ Public Class XMLSettings
 
         Try
 
+            ' Load the existing file first so its other settings are kept
+            If ds Is Nothing AndAlso File.Exists(xmlFile) Then
+                ds = New DataSet
+                ds.ReadXml(xmlFile)
+            End If
+
             ' Assumption: if the DataSet is nothing then the file does not exist
             If ds Is Nothing Then
 
-                ' The file is read only in GetSetting; if no read has happened yet this new
-                ' DataSet holds just this setting, and WriteXml saves that over the file.
+                ' The file does not exist yet, so this new DataSet holds just this setting,
+                ' and WriteXml creates the file with it.
                 ds = New DataSet
                 dt = CreateDT(Settings, Key, Value)
                 ds.Tables.Add(dt)
@@ -120,8 +126,7 @@ Public Class XMLSettings
                 Else
                     ds = New DataSet
                     ds.ReadXml(xmlFile)
-                    ' A missing section leaves dt Nothing; the loop below then throws, and the
-                    ' method returns Nothing, which the typed overloads turn into their default.
+                    ' A missing section leaves dt Nothing, and the default is returned below.
                     dt = ds.Tables(Settings)
                 End If
 
@@ -131,6 +136,8 @@ Public Class XMLSettings
                 dt = ds.Tables(Settings)
 
             End If
+
+            If dt Is Nothing Then Return keyvalue
 
             For i = 0 To dt.Rows.Count - 1
                 dr = dt.Rows(i)
