@@ -20,9 +20,9 @@ Friend Class fclsOptions
         ' User-defined apps
 
         ' reset background colour in case any were set in error
-        txtUserApp1Name.BackColor = System.Drawing.SystemColors.Control
-        txtUserApp2Name.BackColor = System.Drawing.SystemColors.Control
-        txtUserApp3Name.BackColor = System.Drawing.SystemColors.Control
+        txtUserApp1Name.BackColor = System.Drawing.SystemColors.Window
+        txtUserApp2Name.BackColor = System.Drawing.SystemColors.Window
+        txtUserApp3Name.BackColor = System.Drawing.SystemColors.Window
 
         ' check if correct information entered
         If txtUserApp1Path.Text = "" Then chkUserApp1.Checked = False
@@ -34,7 +34,7 @@ Friend Class fclsOptions
         ' open before any setting is written, so a failed check saves nothing.
         If chkUserApp1.Checked = True And txtUserApp1Name.Text = "" Then
             ' The highlight stays until the next OK press, where all three name boxes are reset to
-            ' Control before checking again.
+            ' Window before checking again.
             txtUserApp1Name.BackColor = System.Drawing.Color.FromArgb(-16192)
             MsgBox("Please enter a name for user-defined program 1", MsgBoxStyle.Exclamation, "Required information missing")
             txtUserApp1Name.Focus()
@@ -217,6 +217,7 @@ Friend Class fclsOptions
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 SetButtonColour(.Color)
             End If
+            .Dispose()
         End With
 
     End Sub
@@ -289,6 +290,7 @@ Friend Class fclsOptions
                 txtName.Text = IO.Path.GetFileNameWithoutExtension(.FileName)
                 picIcon.Image = SetIcon(.FileName)
             End If
+            .Dispose()
         End With
     End Sub
 
