@@ -195,6 +195,20 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub SettingsFileKeepsItsKeysAndGivesDefaultsForMissingSections()
+        Dim Folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Jalrodex", "Settings Test")
+        If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
+        Dim Settings = Function() New XMLSettings(XMLSettings.SettingHive.CurrentUser, "Jalrodex", "Settings Test")
+        Settings().SaveSetting("Windows", "MDITop", 5)
+        ' A later run that saves before it reads keeps what the earlier run stored.
+        Settings().SaveSetting("WinOpen", "OhmsLaw", True)
+        Dim Read As XMLSettings = Settings()
+        Assert.Equal(5, Read.GetSetting("Windows", "MDITop", 0))
+        Assert.Equal("Reports", Read.GetSetting("Options", "DefaultPath", "Reports"))
+        Directory.Delete(Folder, True)
+    End Sub
+
+    <Fact>
     Public Sub ReportsAndProgramsOpenWithWhatOptionsSet()
         Dim Editor As String = Path.Combine(Path.GetTempPath, "EAEditor.sh")
         Dim Opened As String = Path.Combine(Path.GetTempPath, "EAOpened.txt")
