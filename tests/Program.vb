@@ -22,9 +22,6 @@ Module Program
                    End If
                    Seeded = True
                    Dim Version As Version = GetType(fclsAssistant).Assembly.GetName().Version
-                   ' A save before the first read would overwrite each settings file with that one key.
-                   AllUsers.GetSetting("Options", "RegisteredVersion", "")
-                   CurrentUser.GetSetting("Options", "ShowSplashScreen", True)
                    AllUsers.SaveSetting("Options", "RegisteredVersion", Version.Major & "." & Version.Minor)
                    CurrentUser.SaveSetting("Options", "ShowSplashScreen", False)
                    CurrentUser.SaveSetting("Options", "AutoUpdate", False)
