@@ -44,8 +44,12 @@ Module WebServer
             Console.WriteLine(Request(0) & " " & Request(1) & " " & Status)
 
             Dim Head() As Byte = Encoding.ASCII.GetBytes("HTTP/1.1 " & Status & vbCrLf & "Content-Length: " & Body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
-            Stream.Write(Head, 0, Head.Length)
-            If Request(0) <> "HEAD" Then Stream.Write(Body, 0, Body.Length)
+            Try
+                Stream.Write(Head, 0, Head.Length)
+                If Request(0) <> "HEAD" Then Stream.Write(Body, 0, Body.Length)
+            Catch ex As IOException
+                ' The client hung up before the whole file was sent, as a failed download does.
+            End Try
         End Using
     End Sub
 
