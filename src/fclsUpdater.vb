@@ -165,41 +165,50 @@ Public Class fclsUpdater
         Dim updateStatusInvoker As New UpdateStatusSafe(AddressOf UpdateStatus)
         Me.Invoke(updateStatusInvoker, New Object() {0, 0, 0, 0})
 
-        If My.Computer.FileSystem.DirectoryExists(UpdatePath) = False Then
-            My.Computer.FileSystem.CreateDirectory(UpdatePath)
-        End If
-
-        Dim filehere As New FileStream(UpdatePath & e.Argument, FileMode.Create)
-        Dim totalBytesDownloaded As Integer
-        Dim speed As Integer = -1
-        Dim stopWatch As New Stopwatch
-        Dim count As Integer = 0
-
-        Do
-            If BackgroundWorker1.CancellationPending Then
-                Exit Do
+        Dim filehere As FileStream = Nothing
+        Try
+            If My.Computer.FileSystem.DirectoryExists(UpdatePath) = False Then
+                My.Computer.FileSystem.CreateDirectory(UpdatePath)
             End If
-            stopWatch.Start()
-            Dim buffer(4095) As Byte
-            Dim readBytes As Integer = response.GetResponseStream().Read(buffer, 0, 4096)
-            totalBytesDownloaded += readBytes
-            Dim progressPercentage As Int16 = totalBytesDownloaded * 100 / fileSize
-            Me.Invoke(updateStatusInvoker, New Object() {fileSize, totalBytesDownloaded, progressPercentage, speed})
 
-            If readBytes = 0 Then
-                Exit Do
-            Else
-                filehere.Write(buffer, 0, readBytes)
-                stopWatch.Stop()
-                count += 1
-                If count >= 5 Then
-                    ' No speed can be worked out when no time has passed.
-                    If stopWatch.ElapsedMilliseconds > 0 Then speed = 20 * 1024 / (stopWatch.ElapsedMilliseconds / 1000)
-                    stopWatch.Reset()
-                    count = 0
+            filehere = New FileStream(UpdatePath & e.Argument, FileMode.Create)
+            Dim totalBytesDownloaded As Integer
+            Dim speed As Integer = -1
+            Dim stopWatch As New Stopwatch
+            Dim count As Integer = 0
+
+            Do
+                If BackgroundWorker1.CancellationPending Then
+                    Exit Do
                 End If
-            End If
-        Loop
+                stopWatch.Start()
+                Dim buffer(4095) As Byte
+                Dim readBytes As Integer = response.GetResponseStream().Read(buffer, 0, 4096)
+                totalBytesDownloaded += readBytes
+                Dim progressPercentage As Int16 = If(fileSize > 0, CLng(totalBytesDownloaded) * 100 / fileSize, 0)
+                Me.Invoke(updateStatusInvoker, New Object() {fileSize, totalBytesDownloaded, progressPercentage, speed})
+
+                If readBytes = 0 Then
+                    Exit Do
+                Else
+                    filehere.Write(buffer, 0, readBytes)
+                    stopWatch.Stop()
+                    count += 1
+                    If count >= 5 Then
+                        ' No speed can be worked out when no time has passed.
+                        If stopWatch.ElapsedMilliseconds > 0 Then speed = 20 * 1024 / (stopWatch.ElapsedMilliseconds / 1000)
+                        stopWatch.Reset()
+                        count = 0
+                    End If
+                End If
+            Loop
+        Catch
+            ' A failed download gives back its connection and file, or the next check waits for the
+            ' connection and the update folder cannot be deleted.
+            response.Close()
+            If filehere IsNot Nothing Then filehere.Close()
+            Throw
+        End Try
 
         'flush out
         response.GetResponseStream().Close()
@@ -215,14 +224,14 @@ Public Class fclsUpdater
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, _
                                                      ByVal e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
-        If e.Result = DLRESULTSTATE.DLCANCELLED Then
+        If e.Error Is Nothing AndAlso e.Result = DLRESULTSTATE.DLCANCELLED Then
             prgDownloadProgress.Visible = False
             'Delete update DIR (remove any files there)
             If My.Computer.FileSystem.DirectoryExists(UpdatePath) = True Then
                 My.Computer.FileSystem.DeleteDirectory(UpdatePath, FileIO.DeleteDirectoryOption.DeleteAllContents)
             End If
             lblInfo.Text = "Download cancelled. You can install this update later by choosing 'Check for New Version' from the 'Help' menu"
-        ElseIf e.Result = DLRESULTSTATE.DLERROR Then
+        ElseIf e.Error IsNot Nothing OrElse e.Result = DLRESULTSTATE.DLERROR Then
             prgDownloadProgress.Visible = False
             If My.Computer.FileSystem.DirectoryExists(UpdatePath) = True Then
                 My.Computer.FileSystem.DeleteDirectory(UpdatePath, FileIO.DeleteDirectoryOption.DeleteAllContents)

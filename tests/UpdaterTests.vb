@@ -34,18 +34,24 @@ Public Class UpdaterTests
         Dim Marker As String = Path.Combine(Path.GetTempPath, "EAUpdateRan")
         Directory.CreateDirectory(Folder)
         File.Delete(Marker)
-        ' Large enough that some five reads take under a millisecond, where no speed can be worked out.
-        File.WriteAllBytes(Path.Combine(Folder, "update.bin"), New Byte(4999999) {})
+        ' Over 21 MB, where the percentage overflowed, and large enough that some five reads take under a millisecond, where no speed can be worked out.
+        File.WriteAllBytes(Path.Combine(Folder, "update.bin"), New Byte(21999999) {})
         File.WriteAllText(Path.Combine(Folder, "assistupd.xml"),
             "<update><version>9.9</version><file>update.bin</file><run>../../../../../../../../bin/touch</run><arguments>" & Marker & "</arguments></update>")
         Dim Port As Integer = FreePort()
         Dim Server As Process = Process.Start("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServer.exe") & """ " & Port & " """ & Site & """")
         Try
             Threading.Thread.Sleep(1500)
+            ' A file where the download folder goes makes saving the download fail.
+            Dim Blocker As String = UpdatePath.TrimEnd("\"c)
+            If Directory.Exists(Blocker) Then Directory.Delete(Blocker, True)
+            File.WriteAllText(Blocker, "")
+            Assert.StartsWith("Unable to download update file(s)", CheckForUpdate(Port, True))
+            File.Delete(Blocker)
             Dim Message As String = CheckForUpdate(Port, True)
             Assert.StartsWith("Download complete", Message)
             Assert.True(UpdateReady)
-            Assert.Equal(5000000L, New FileInfo(UpdatePath & "update.bin").Length)
+            Assert.Equal(22000000L, New FileInfo(UpdatePath & "update.bin").Length)
             UI.Run(Sub() Assert.False(Main.Visible))
             Threading.Thread.Sleep(1000)
             Assert.True(File.Exists(Marker))
